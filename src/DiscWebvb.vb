@@ -1,0 +1,5 @@
+Public Class DiscWebvb
+    Property Webhook
+    Property Commission_Percentage
+
+End Class
