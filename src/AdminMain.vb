@@ -8,7 +8,7 @@ Imports Newtonsoft.Json
 Public Class AdminMain
     Dim ifc As FirebaseConfig = New FirebaseConfig With {
         .AuthSecret = "YOUR_FIREBASE_AUTH_SECRET",
-        .BasePath = "https://your-project.firebaseio.com/"
+        .BasePath = My.Settings.BasePath
     }
     Dim client As IFirebaseClient
 

@@ -27,7 +27,7 @@ Public Class Main
     ReadOnly Sold_By = Login.Uname
     ReadOnly Config As New FirebaseConfig() With {
         .AuthSecret = "YOUR_FIREBASE_AUTH_SECRET",
-        .BasePath = "https://dealership-records.example/"
+        .BasePath = My.Settings.BasePath
         }
     Dim Client As IFirebaseClient
 
@@ -35,8 +35,8 @@ Public Class Main
         Try
             Client = New FirebaseClient(Config)
             Dim Response As FirebaseResponse = Client.Get("Vehicles/")
-            ' Each child of Vehicles/ is one manufacturer. Its Name is later used as the path key
-            ' in the model lookup, so Name must match the node key.
+            ' Each child of Vehicles/ is one manufacturer, listed by its node key, which the model
+            ' lookup then uses as the path key.
             Dim records As Dictionary(Of String, Category) = JsonConvert.DeserializeObject(Of Dictionary(Of String, Category))(Response.Body.ToString())
             FetchData(records)
         Catch ex As Exception
@@ -45,7 +45,7 @@ Public Class Main
     End Sub
     Sub FetchData(records As Dictionary(Of String, Category))
         For Each item In records
-            Guna2ComboBox1.Items.Add(item.Value.Name)
+            Guna2ComboBox1.Items.Add(item.Key)
         Next
     End Sub
     Sub UpdateRT(records As Dictionary(Of String, Category))
@@ -218,7 +218,7 @@ Public Class Main
 
     Private Async Sub Get_Time()
         Try
-            Dim client = New NtpClient("us.pool.ntp.org")
+            Dim client = New NtpClient(My.Settings.NtpServer)
             Dim result As RequestTimeResult = Await client.RequestTimeAsync()
             ' NTP gives UTC, which is converted to the named zone here.
             Current_Time_UK =

@@ -79,6 +79,24 @@ Namespace My
                 Me("Check") = value
             End Set
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8099/")>  _
+        Public ReadOnly Property BasePath() As String
+            Get
+                Return CType(Me("BasePath"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("127.0.0.1")>  _
+        Public ReadOnly Property NtpServer() As String
+            Get
+                Return CType(Me("NtpServer"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
