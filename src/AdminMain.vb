@@ -87,7 +87,7 @@ Public Class AdminMain
             ' The client is only created here, so delete works only after a fetch has run on this
             ' form.
             client = New FireSharp.FirebaseClient(ifc)
-            Dim response As FirebaseResponse = client.Get("Main/Vehicles")
+            Dim response As FirebaseResponse = client.Get("Transactionn")
             ' The response is deserialised into a dictionary keyed by node name. An empty node
             ' gives Nothing, and the loop in FetchDataInDataGrid then throws into its catch.
             Dim data As Dictionary(Of String, InsData) = JsonConvert.DeserializeObject(Of Dictionary(Of String, InsData))(response.Body.ToString())
@@ -110,7 +110,7 @@ Public Class AdminMain
                 ' The delete path uses the Transaction_ID cell, so that column must stay at index
                 ' 10 in both the designer column order and the Rows.Add call.
                 Dim value As Object = Guna2DataGridView1.SelectedRows(0).Cells(10).Value
-                Dim res As FirebaseResponse = client.Delete("Main/Vehicles/" + value)
+                Dim res As FirebaseResponse = client.Delete("Transactionn/" + value)
                 Main.Guna2MessageDialog1.Buttons = Guna.UI2.WinForms.MessageDialogButtons.OK
                 Main.Guna2MessageDialog1.Show("Record deleted successfully")
                 ' Reload so the grid no longer shows the deleted record.

@@ -75,6 +75,6 @@ Public Class Login
         screen.Dock = DockStyle.Fill
         Controls.Add(screen)
         screen.Show()
-        Guna2ControlBox1.BringToFront()
+        screen.SendToBack()
     End Sub
 End Class

@@ -225,7 +225,7 @@ Public Class Main
                 TimeZoneInfo.ConvertTimeFromUtc(result.NtpTime,
                                                 TimeZoneInfo.FindSystemTimeZoneById("Astrakhan Standard Time"))
 
-            Dim Current_Time_UNC As String = "yyyy-MM-dd hh:mm:ss"
+            Dim Current_Time_UNC As String = "yyyy-MM-dd HH:mm:ss"
             ' The round trip through a string drops fractional seconds.
             Current_Time_UK = CDate(Format(Current_Time_UK, Current_Time_UNC))
         Catch ex As Exception

@@ -16,6 +16,7 @@ export TZDIR="$run/zoneinfo"
 export MONO_IOMAP=all
 
 pids=()
+export WEBHOOK_LOG="$run/server.log"
 trap 'kill "${pids[@]}" 2>/dev/null; rm -rf "$run"' EXIT
 mono "$here/Server/bin/Debug/net48/Server.exe" "$here/seed.json" > >(tee "$run/server.log") 2>&1 &
 pids+=($!)

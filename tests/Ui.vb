@@ -1,8 +1,11 @@
 ' Test helper: runs the app's forms on one UI thread, as the app does (their default instances
-' belong to the thread that makes them), and answers every message box the app shows.
+' belong to the thread that makes them), answers every dialog the app shows, and reads the
+' stand-in database.
 Imports System.Collections.Concurrent
+Imports System.Net
 Imports System.Reflection
 Imports System.Threading
+Imports Newtonsoft.Json.Linq
 Imports App = Premium_Deluxe_Motorsport_2._0.My.MyProject
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
@@ -10,9 +13,10 @@ Imports App = Premium_Deluxe_Motorsport_2._0.My.MyProject
 Module Ui
     ''' <summary>Texts of the message boxes shown, in order.</summary>
     Public ReadOnly Shown As New ConcurrentQueue(Of String)
-    ''' <summary>The button the next message boxes are answered with (by default their first:
-    ''' OK, or Yes).</summary>
-    Public Answer As DialogResult = DialogResult.None
+    ''' <summary>Called with each message box's text before it is answered.</summary>
+    Public WhenShown As Action(Of String)
+    ''' <summary>The folder that a folder dialog is answered with; Nothing cancels it.</summary>
+    Public Folder As String
     Private ReadOnly invoker As Control = Start()
 
     Private Function Start() As Control
@@ -25,24 +29,38 @@ Module Ui
                                    End Sub) With {.IsBackground = True}
         uiThread.SetApartmentState(ApartmentState.STA)
         uiThread.Start()
-        Dim answerer As New Thread(AddressOf AnswerBoxes) With {.IsBackground = True}
+        Dim answerer As New Thread(AddressOf AnswerDialogs) With {.IsBackground = True}
         answerer.Start()
         Return made.Take()
     End Function
 
-    ''' <summary>Mono's message box is a form of its own; its text and buttons are private.</summary>
-    Private Sub AnswerBoxes()
+    ''' <summary>
+    ''' Answers each message box with its first button (OK, or Yes). Mono's message box and folder
+    ''' dialog are forms of their own, whose text, buttons and owner are private.
+    ''' </summary>
+    Private Sub AnswerDialogs()
         Dim answered As New HashSet(Of Form)
+        Dim flags = BindingFlags.Instance Or BindingFlags.NonPublic
         Do
             Thread.Sleep(50)
-            For Each box In Application.OpenForms.Cast(Of Form).ToArray()
-                If box.GetType().Name <> "MessageBoxForm" OrElse Not box.Visible OrElse answered.Contains(box) Then Continue For
-                answered.Add(box)
-                Dim flags = BindingFlags.Instance Or BindingFlags.NonPublic
-                Shown.Enqueue(CStr(box.GetType().GetField("msgbox_text", flags).GetValue(box)))
-                Dim buttons = CType(box.GetType().GetField("buttons", flags).GetValue(box), Button())
-                Dim choice = buttons.First(Function(b) b IsNot Nothing AndAlso (Answer = DialogResult.None OrElse b.DialogResult = Answer))
-                box.BeginInvoke(New Action(AddressOf choice.PerformClick))
+            For Each dialog In Application.OpenForms.Cast(Of Form).ToArray()
+                If Not dialog.Visible OrElse Not answered.Add(dialog) Then Continue For
+                Dim type = dialog.GetType()
+                If type.Name = "MessageBoxForm" Then
+                    Dim text = CStr(type.GetField("msgbox_text", flags).GetValue(dialog))
+                    WhenShown?.Invoke(text)
+                    Shown.Enqueue(text)
+                    Dim buttons = CType(type.GetField("buttons", flags).GetValue(dialog), Button())
+                    dialog.BeginInvoke(New Action(AddressOf buttons(0).PerformClick))
+                ElseIf type.Name = "DialogForm" Then
+                    Dim browser = CType(type.GetField("owner", flags).GetValue(dialog), FolderBrowserDialog)
+                    dialog.BeginInvoke(Sub()
+                                           If Folder IsNot Nothing Then browser.SelectedPath = Folder
+                                           dialog.DialogResult = If(Folder Is Nothing, DialogResult.Cancel, DialogResult.OK)
+                                       End Sub)
+                Else
+                    answered.Remove(dialog)
+                End If
             Next
         Loop
     End Sub
@@ -73,7 +91,7 @@ Module Ui
         Return texts.ToArray()
     End Function
 
-    ''' <summary>Starts as the app starts: a fresh login window, shown, with no screen opened yet.</summary>
+    ''' <summary>Starts as the app starts: fresh forms, and the login window shown.</summary>
     Sub OpenLogin()
         Run(Sub()
                 App.Forms.Login = Nothing
@@ -82,7 +100,6 @@ Module Ui
                 App.Forms.Login.Show()
             End Sub)
         TakeShown()
-        Answer = DialogResult.None
     End Sub
 
     ''' <summary>Types the name and password into the login window and presses Login.</summary>
@@ -93,4 +110,28 @@ Module Ui
                 App.Forms.Login.Guna2GradientButton1.PerformClick()
             End Sub)
     End Sub
+
+    ''' <summary>Reads a node of the stand-in database.</summary>
+    Function Db(path As String) As JToken
+        Using web As New WebClient With {.Encoding = Text.Encoding.UTF8}
+            Return JToken.Parse(web.DownloadString(BasePath & path & ".json"))
+        End Using
+    End Function
+
+    ''' <summary>Stores a sale in the stand-in database, as the sales screen stores one.</summary>
+    Sub PutSale(tid As Integer, customer As String)
+        Using web As New WebClient With {.Encoding = Text.Encoding.UTF8}
+            web.UploadString(BasePath & "Transactionn/" & tid & ".json", "PUT", New JObject From {
+                {"Sold_By", "jsmith"}, {"Vehicle_Name", "A4 Audi "}, {"Vehicle_Plate_Number", "XY12ZZZ"},
+                {"Customer_Name", customer}, {"Customer_ID", "C-" & tid}, {"Price", "42000"},
+                {"Payment_Method", "Cash"}, {"Commission", "4200"}, {"TimeStamp", "12/1/2026 10:00:00"},
+                {"Phone_No", "555-0100"}, {"TID", tid.ToString()}}.ToString())
+        End Using
+    End Sub
+
+    ReadOnly Property BasePath As String
+        Get
+            Return Premium_Deluxe_Motorsport_2._0.My.MySettings.Default.BasePath
+        End Get
+    End Property
 End Module

@@ -115,7 +115,7 @@ Public Class Guna2ComboBox
     Protected Overrides Sub OnDrawItem(e As DrawItemEventArgs)
         e.DrawBackground()
         If e.Index >= 0 Then
-            TextRenderer.DrawText(e.Graphics, GetItemText(Items(e.Index)), Font, e.Bounds, ForeColor,
+            TextRenderer.DrawText(e.Graphics, GetItemText(Items(e.Index)), Font, e.Bounds, e.ForeColor,
                                   TextFormatFlags.Left Or TextFormatFlags.VerticalCenter)
         End If
         e.DrawFocusRectangle()
