@@ -25,6 +25,9 @@ Module Ui
                                        Dim c As New Control()
                                        Dim handle = c.Handle
                                        made.Add(c)
+                                       ' Mono at times fails to paint a label (a GDI+ error); it is
+                                       ' logged rather than shown in a dialog that would stop the run.
+                                       AddHandler Application.ThreadException, Sub(sender, e) Console.Error.WriteLine(e.Exception)
                                        Application.Run()
                                    End Sub) With {.IsBackground = True}
         uiThread.SetApartmentState(ApartmentState.STA)
@@ -43,7 +46,13 @@ Module Ui
         Dim flags = BindingFlags.Instance Or BindingFlags.NonPublic
         Do
             Thread.Sleep(50)
-            For Each dialog In Application.OpenForms.Cast(Of Form).ToArray()
+            Dim open As Form()
+            Try
+                open = Application.OpenForms.Cast(Of Form).ToArray()
+            Catch ex As InvalidOperationException ' the list changed while it was read
+                Continue Do
+            End Try
+            For Each dialog In open
                 If Not dialog.Visible OrElse Not answered.Add(dialog) Then Continue For
                 Dim type = dialog.GetType()
                 If type.Name = "MessageBoxForm" Then

@@ -72,20 +72,11 @@ End Class
 
 ''' <summary>A button that closes its form; a disabled one does nothing.</summary>
 Public Class Guna2ControlBox
-    Inherits Button
+    Inherits Guna2GradientButton
 
     Public Sub New()
         Text = "X"
     End Sub
-
-    Public Property FillColor As Color
-        Get
-            Return BackColor
-        End Get
-        Set(value As Color)
-            BackColor = value
-        End Set
-    End Property
 
     Protected Overrides Sub OnClick(e As EventArgs)
         If Not Enabled Then Return
