@@ -6,6 +6,19 @@ Public Class RecordsTests
         Return App.Forms.AdminMain.Guna2DataGridView1.Rows.Cast(Of DataGridViewRow).SingleOrDefault(Function(r) CStr(r.Cells("Transaction_ID").Value) = tid.ToString())
     End Function
 
+    ''' <summary>The PDF's content streams, inflated (each is zlib: a 2-byte header, then deflate).</summary>
+    Private Function PageText(pdf As Byte()) As String
+        Dim latin1 = Text.Encoding.GetEncoding(28591), raw = latin1.GetString(pdf), pages As New Text.StringBuilder
+        For Each part In Text.RegularExpressions.Regex.Matches(raw, "stream\r?\n(.*?)endstream", Text.RegularExpressions.RegexOptions.Singleline).Cast(Of Text.RegularExpressions.Match)
+            Dim bytes = latin1.GetBytes(part.Groups(1).Value)
+            Using inflated As New IO.Compression.DeflateStream(New IO.MemoryStream(bytes, 2, bytes.Length - 2), IO.Compression.CompressionMode.Decompress),
+                  reader As New IO.StreamReader(inflated, latin1)
+                pages.Append(reader.ReadToEnd())
+            End Using
+        Next
+        Return pages.ToString()
+    End Function
+
     <Fact>
     Public Sub RecordsListEverySaleAndSaveRecordReloads()
         PutSale(901, "Bob Green")
@@ -52,6 +65,7 @@ Public Class RecordsTests
             Assert.Equal({"Daily Vehicle Records has been generated successfully"}, TakeShown())
             Dim pdf = IO.File.ReadAllBytes(IO.Path.Combine(Folder, "Daily Report.pdf"))
             Assert.Equal("%PDF", Text.Encoding.ASCII.GetString(pdf, 0, 4))
+            Assert.Contains("(Eve Grey)", PageText(pdf))
         Finally
             IO.Directory.Delete(Folder, True)
             Folder = Nothing
