@@ -14,9 +14,10 @@ ln -s /usr/share/zoneinfo/Europe/Astrakhan "$run/zoneinfo/Astrakhan Standard Tim
 export TZDIR="$run/zoneinfo"
 # AdminMain writes "<folder>\Daily Report.pdf".
 export MONO_IOMAP=all
+# What the webhook stand-in printed, for the tests to read.
+export WEBHOOK_LOG="$run/server.log"
 
 pids=()
-export WEBHOOK_LOG="$run/server.log"
 trap 'kill "${pids[@]}" 2>/dev/null; rm -rf "$run"' EXIT
 mono "$here/Server/bin/Debug/net48/Server.exe" "$here/seed.json" > >(tee "$run/server.log") 2>&1 &
 pids+=($!)
