@@ -38,55 +38,83 @@ Module Ui
     End Function
 
     ''' <summary>
-    ''' Answers each message box with its first button (OK, or Yes). Mono's message box and folder
+    ''' Answers each message box with its first button (OK, or Yes), again on each pass until it has
+    ''' closed: a click that comes before the box takes it is lost. Mono's message box and folder
     ''' dialog are forms of their own, whose text, buttons and owner are private.
     ''' </summary>
     Private Sub AnswerDialogs()
-        Dim answered As New HashSet(Of Form)
-        Dim flags = BindingFlags.Instance Or BindingFlags.NonPublic
+        Dim recorded As New HashSet(Of Form)
         Do
             Thread.Sleep(50)
-            Dim open As Form()
-            Try
-                open = Application.OpenForms.Cast(Of Form).ToArray()
-            Catch ex As InvalidOperationException ' the list changed while it was read
-                Continue Do
-            End Try
-            For Each dialog In open
-                If Not dialog.Visible OrElse Not answered.Add(dialog) Then Continue For
+            For Each dialog In OpenForms()
+                If Not dialog.Visible Then Continue For
                 Dim type = dialog.GetType()
                 If type.Name = "MessageBoxForm" Then
-                    Dim text = CStr(type.GetField("msgbox_text", flags).GetValue(dialog))
-                    WhenShown?.Invoke(text)
-                    Shown.Enqueue(text)
-                    Dim buttons = CType(type.GetField("buttons", flags).GetValue(dialog), Button())
-                    dialog.BeginInvoke(New Action(AddressOf buttons(0).PerformClick))
+                    If recorded.Add(dialog) Then
+                        Dim text = [Private](Of String)(dialog, "msgbox_text")
+                        WhenShown?.Invoke(text)
+                        Shown.Enqueue(text)
+                    End If
+                    Dim buttons = [Private](Of Button())(dialog, "buttons")
+                    Answer(dialog, AddressOf buttons(0).PerformClick)
                 ElseIf type.Name = "DialogForm" Then
-                    Dim browser = CType(type.GetField("owner", flags).GetValue(dialog), FolderBrowserDialog)
-                    dialog.BeginInvoke(Sub()
-                                           If Folder IsNot Nothing Then browser.SelectedPath = Folder
-                                           dialog.DialogResult = If(Folder Is Nothing, DialogResult.Cancel, DialogResult.OK)
-                                       End Sub)
-                Else
-                    answered.Remove(dialog)
+                    Dim browser = [Private](Of FolderBrowserDialog)(dialog, "owner")
+                    Answer(dialog, Sub()
+                                       If Folder IsNot Nothing Then browser.SelectedPath = Folder
+                                       dialog.DialogResult = If(Folder Is Nothing, DialogResult.Cancel, DialogResult.OK)
+                                   End Sub)
                 End If
             Next
         Loop
     End Sub
 
-    Sub Run(action As Action)
-        invoker.Invoke(action)
+    Private Sub Answer(dialog As Form, action As Action)
+        Try
+            dialog.BeginInvoke(Sub() If dialog.Visible Then action())
+        Catch ex As InvalidOperationException ' closed in the meantime
+        End Try
     End Sub
 
+    Private Function [Private](Of T)(dialog As Form, field As String) As T
+        Return CType(dialog.GetType().GetField(field, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(dialog), T)
+    End Function
+
+    Private Function OpenForms() As Form()
+        Do
+            Try
+                Return Application.OpenForms.Cast(Of Form).ToArray()
+            Catch ex As InvalidOperationException ' the list changed while it was read
+            End Try
+        Loop
+    End Function
+
+    ''' <summary>The windows open now, with the text of each message box.</summary>
+    Private Function StillOpen() As String
+        Return String.Join(", ", From form In OpenForms() Where form.Visible
+                                 Select If(form.GetType().Name = "MessageBoxForm",
+                                           "message box """ & [Private](Of String)(form, "msgbox_text") & """",
+                                           form.GetType().Name))
+    End Function
+
+    Sub Run(action As Action)
+        [Get](Of Object)(Function()
+                             action()
+                             Return Nothing
+                         End Function)
+    End Sub
+
+    ''' <summary>Reads on the UI thread; fails, naming the open windows, when it is stuck for 60 s.</summary>
     Function [Get](Of T)(read As Func(Of T)) As T
-        Return CType(invoker.Invoke(read), T)
+        Dim pending = invoker.BeginInvoke(read)
+        Assert.True(pending.AsyncWaitHandle.WaitOne(TimeSpan.FromSeconds(60)), "the UI thread is stuck; open: " & StillOpen())
+        Return CType(invoker.EndInvoke(pending), T)
     End Function
 
     ''' <summary>Waits up to 20 s for the condition, read on the UI thread.</summary>
     Sub WaitFor(condition As Func(Of Boolean))
         Dim deadline = DateTime.Now.AddSeconds(20)
         Do Until [Get](condition)
-            Assert.True(DateTime.Now < deadline, "timed out")
+            Assert.True(DateTime.Now < deadline, "timed out; open: " & StillOpen())
             Thread.Sleep(100)
         Loop
     End Sub
