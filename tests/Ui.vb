@@ -106,7 +106,7 @@ Module Ui
     ''' <summary>Reads on the UI thread; fails, naming the open windows, when it is stuck for 60 s.</summary>
     Function [Get](Of T)(read As Func(Of T)) As T
         Dim pending = invoker.BeginInvoke(read)
-        Assert.True(pending.AsyncWaitHandle.WaitOne(TimeSpan.FromSeconds(60)), "the UI thread is stuck; open: " & StillOpen())
+        If Not pending.AsyncWaitHandle.WaitOne(TimeSpan.FromSeconds(60)) Then Assert.Fail("the UI thread is stuck; open: " & StillOpen())
         Return CType(invoker.EndInvoke(pending), T)
     End Function
 
@@ -114,7 +114,7 @@ Module Ui
     Sub WaitFor(condition As Func(Of Boolean))
         Dim deadline = DateTime.Now.AddSeconds(20)
         Do Until [Get](condition)
-            Assert.True(DateTime.Now < deadline, "timed out; open: " & StillOpen())
+            If DateTime.Now >= deadline Then Assert.Fail("timed out; open: " & StillOpen())
             Thread.Sleep(100)
         Loop
     End Sub
