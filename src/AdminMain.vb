@@ -28,7 +28,7 @@ Public Class AdminMain
                 Guna2DataGridView1.Rows.Add(item.Value.Sold_By, item.Value.Vehicle_Name, item.Value.Vehicle_Plate_Number, item.Value.Customer_Name, item.Value.Customer_ID, item.Value.Price, item.Value.Payment_Method, item.Value.Commission, item.Value.TimeStamp, item.Value.Phone_No, item.Value.TID)
             Next
         Catch ex As Exception
-            If (ex.Message = "Column 'columName' does not belong to table .") Then
+            If records Is Nothing Then
                 Main.Guna2MessageDialog1.Buttons = Guna.UI2.WinForms.MessageDialogButtons.OK
                 Main.Guna2MessageDialog1.Show("There is no Vehicle Record")
             Else

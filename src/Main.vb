@@ -123,9 +123,10 @@ Public Class Main
                         Name_of_Vehicle = Guna2ComboBox2.Text & " " & Guna2ComboBox1.Text & " "
                         Vehicle_Number_Plate = Guna2TextBox5.Text
                         Commission = Guna2TextBox6.Text
-                        ' Stays disabled until RunWorkerCompleted re-enables it, so the app cannot
-                        ' be closed mid-save.
+                        ' Both stay disabled until RunWorkerCompleted re-enables them, so the app
+                        ' cannot be closed, nor the fields above overwritten by another save, mid-save.
                         Login.Guna2ControlBox1.Enabled = False
+                        Guna2GradientButton1.Enabled = False
 
                         ' A click while a save is running only requests cancellation; no second
                         ' save starts.
@@ -166,16 +167,17 @@ Public Class Main
 
     Private Sub BackgroundWorker1_DoWork(sender As Object, e As DoWorkEventArgs) Handles BackgroundWorker1.DoWork
         Try
-            ' Get_Time is an Async Sub, so it returns at its first Await, and the timestamp below
-            ' is whatever Current_Time_UK holds at that moment.
-            Get_Time()
-            Dim incrementer = New Transaction
-            ' Counter step: if Inc holds 41, this sale becomes 42, Inc is set to 42, and the
-            ' record goes to Transactionn/42.
-            Dim Response As FirebaseResponse = Client.Get("Inc")
+            ' Waits for the time, so the timestamp below is the time of this save.
+            Get_Time().Wait()
+            Dim incrementer = New Transaction With {
+                .Transaction_ID = New Dictionary(Of String, Object) From {{".sv", New Dictionary(Of String, Integer) From {{"increment", 1}}}}
+                }
+            ' Counter step, done by the database in one request so that two saves at once get
+            ' different numbers: if Inc holds 41, Inc is set to 42 and answered back, this sale
+            ' becomes 42, and the record goes to Transactionn/42.
+            Dim Response As FirebaseResponse = Client.Set("Inc", incrementer)
             incrementer = Response.ResultAs(Of Transaction)
             x = CInt(incrementer.Transaction_ID)
-            x += 1
             Dim data As New InsData With {
                 .Customer_Name = Customer_Name,
                 .Customer_ID = Customer_ID,
@@ -189,19 +191,15 @@ Public Class Main
                 .TimeStamp = Current_Time_UK.ToString(),
                 .TID = x.ToString()
                         }
-            Dim increment As New Transaction With {
-                .Transaction_ID = x
-                    }
 
             ' The counter is written before the record it numbers.
-            Dim setincrement = Client.Set("Inc", increment)
             Dim setdata = Client.Set("Transactionn/" & x.ToString(), data)
 
             Guna2MessageDialog1.Buttons = MessageDialogButtons.OK
-            Guna2MessageDialog1.Show("Success")
+            Invoke(Sub() Guna2MessageDialog1.Show("Success"))
         Catch ex As Exception
             Guna2MessageDialog1.Buttons = MessageDialogButtons.OK
-            Guna2MessageDialog1.Show(ex.ToString())
+            Invoke(Sub() Guna2MessageDialog1.Show(ex.ToString()))
         End Try
     End Sub
 
@@ -214,25 +212,26 @@ Public Class Main
         Guna2WinProgressIndicator1.Stop()
         Guna2WinProgressIndicator1.Visible = False
         Login.Guna2ControlBox1.Enabled = True
+        Guna2GradientButton1.Enabled = True
     End Sub
 
-    Private Async Sub Get_Time()
+    Private Async Function Get_Time() As Task
         Try
             Dim client = New NtpClient(My.Settings.NtpServer)
             Dim result As RequestTimeResult = Await client.RequestTimeAsync()
-            ' NTP gives UTC, which is converted to the named zone here.
+            ' NTP gives UTC, which is converted to UK time here.
             Current_Time_UK =
                 TimeZoneInfo.ConvertTimeFromUtc(result.NtpTime,
-                                                TimeZoneInfo.FindSystemTimeZoneById("Astrakhan Standard Time"))
+                                                TimeZoneInfo.FindSystemTimeZoneById("GMT Standard Time"))
 
             Dim Current_Time_UNC As String = "yyyy-MM-dd HH:mm:ss"
             ' The round trip through a string drops fractional seconds.
             Current_Time_UK = CDate(Format(Current_Time_UK, Current_Time_UNC))
         Catch ex As Exception
             Guna2MessageDialog1.Buttons = MessageDialogButtons.OK
-            Guna2MessageDialog1.Show(ex.ToString())
+            Invoke(Sub() Guna2MessageDialog1.Show(ex.ToString()))
         End Try
-    End Sub
+    End Function
 
     Private Sub Guna2GradientButton2_Click(sender As Object, e As EventArgs) Handles Guna2GradientButton2.Click
         'CLEAR BUTTON

@@ -8,9 +8,9 @@ here=$(cd "$(dirname "$0")" && pwd)
 run=$(mktemp -d)
 dotnet build -v q -nologo "$here/Server" >"$run/build.log" 2>&1 || { cat "$run/build.log"; exit 1; }
 
-# Main.Get_Time names the Windows zone id "Astrakhan Standard Time"; Mono here knows only IANA ids.
+# Main.Get_Time names the Windows zone id "GMT Standard Time" (UK); Mono here knows only IANA ids.
 mkdir -p "$run/zoneinfo"
-ln -s /usr/share/zoneinfo/Europe/Astrakhan "$run/zoneinfo/Astrakhan Standard Time"
+ln -s /usr/share/zoneinfo/Europe/London "$run/zoneinfo/GMT Standard Time"
 export TZDIR="$run/zoneinfo"
 # AdminMain writes "<folder>\Daily Report.pdf".
 export MONO_IOMAP=all

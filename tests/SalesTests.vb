@@ -44,17 +44,21 @@ Public Class SalesTests
         Dim whenSaved As New List(Of Boolean)
         Dim loginForm = [Get](Function() App.Forms.Login)
         Dim main = [Get](Function() App.Forms.Main)
+        Dim uk = TimeZoneInfo.FindSystemTimeZoneById("GMT Standard Time"), times As New List(Of Date)
+        Threading.Thread.Sleep(2000) ' so a time kept from when the screen opened is out of range
         WhenShown = Sub(text)
                         If text = "Success" Then whenSaved.AddRange({loginForm.Guna2ControlBox1.Enabled, main.Guna2WinProgressIndicator1.Visible})
                     End Sub
         Try
             For Each pay In {"Cash", "Finance"}
+                times.Add(TimeZoneInfo.ConvertTimeFromUtc(Date.UtcNow, uk).AddSeconds(-1))
                 Run(Sub()
                         FillSale()
                         main.Guna2RadioButton2.Checked = pay = "Finance"
                         main.Guna2GradientButton1.PerformClick()
                     End Sub)
                 WaitFor(Function() loginForm.Guna2ControlBox1.Enabled AndAlso Not main.Guna2WinProgressIndicator1.Visible)
+                times.Add(TimeZoneInfo.ConvertTimeFromUtc(Date.UtcNow, uk))
                 Assert.Equal({"Do you want to print?", "Success", "뽃"}, TakeShown().OrderBy(Function(t) t, StringComparer.Ordinal))
             Next
         Finally
@@ -67,9 +71,9 @@ Public Class SalesTests
                      {"Customer_Name", "Customer_ID", "Phone_No", "Vehicle_Plate_Number", "Vehicle_Name", "Price", "Payment_Method", "Commission", "Sold_By", "TID"}.Select(Function(f) CStr(sale(f))))
         Dim second = Db("Transactionn/" & (last + 2))
         Assert.Equal({"83600", "Finance"}, {CStr(second("Price")), CStr(second("Payment_Method"))})
-        ' The second save stores the time that the first save fetched, in the zone named (UTC+4).
-        Dim stamp = CDate(CStr(second("TimeStamp")))
-        Assert.InRange((stamp - DateTime.UtcNow.AddHours(4)).TotalSeconds, -60, 5)
+        ' Each sale is stamped with UK time, taken while it was saved.
+        Assert.InRange(CDate(CStr(sale("TimeStamp"))), times(0), times(1))
+        Assert.InRange(CDate(CStr(second("TimeStamp"))), times(2), times(3))
         Dim posted = IO.File.ReadAllText(Environment.GetEnvironmentVariable("WEBHOOK_LOG"))
         Assert.Contains("webhook 뻫: Customer_Name >>  Alice Brown" & vbNewLine & "Customer_ID >>  C-1001" & vbNewLine & "Phone_N0 >>  555-0101", posted)
         Assert.Contains("Price >>  Finance: 83600" & vbNewLine & "Commission >>  7600" & vbNewLine & "Number Plate >> AB12CDE" & vbNewLine & "Discord_ID >>  112233445566778899", posted)

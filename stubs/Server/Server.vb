@@ -1,5 +1,6 @@
 ' Stand-in for the two servers the app talks to, which can't be had here: the Firebase Realtime
-' Database (its REST interface: GET, PUT and DELETE on /{path}.json) and the Discord webhook (a
+' Database (its REST interface: GET, PUT and DELETE on /{path}.json, a PUT resolving the server
+' value {".sv": {"increment": n}} and answering what it stored) and the Discord webhook (a
 ' POST of form fields on /webhook, each field printed). It listens on 127.0.0.1:8099 and holds the
 ' JSON tree in memory, loaded at start from the seed file named as its argument.
 Imports System.IO
@@ -47,13 +48,9 @@ Module Server
         Dim keys = path.Substring(0, path.Length - 5).Split({"/"c}, StringSplitOptions.RemoveEmptyEntries)
         Select Case request.HttpMethod
             Case "GET"
-                Dim node As JToken = tree
-                For Each key In keys
-                    node = TryCast(node, JObject)?(key)
-                Next
-                Reply(context, If(node, JValue.CreateNull()).ToString(Formatting.None))
+                Reply(context, If(Find(keys), JValue.CreateNull()).ToString(Formatting.None))
             Case "PUT", "DELETE"
-                Dim value = If(request.HttpMethod = "PUT", JToken.Parse(body), JValue.CreateNull())
+                Dim value = If(request.HttpMethod = "PUT", Resolve(JToken.Parse(body), Find(keys)), JValue.CreateNull())
                 If keys.Length = 0 Then
                     tree = If(TryCast(value, JObject), New JObject)
                 Else
@@ -64,6 +61,31 @@ Module Server
                 Throw New ArgumentException("unsupported method " & request.HttpMethod)
         End Select
     End Sub
+
+    Function Find(keys As String()) As JToken
+        Dim node As JToken = tree
+        For Each key In keys
+            node = TryCast(node, JObject)?(key)
+        Next
+        Return node
+    End Function
+
+    ''' <summary>
+    ''' Replaces each {".sv": {"increment": n}} in value by the whole number stored in its place
+    ''' (none counts as 0) plus n, as Firebase does; requests are handled one at a time.
+    ''' </summary>
+    Function Resolve(value As JToken, current As JToken) As JToken
+        Dim node = TryCast(value, JObject)
+        If node Is Nothing Then Return value
+        Dim increment = node.SelectToken("['.sv'].increment")
+        If increment IsNot Nothing Then
+            Return New JValue(If(current?.Type = JTokenType.Integer, CLng(current), 0L) + CLng(increment))
+        End If
+        For Each child In node.Properties().ToList()
+            child.Value = Resolve(child.Value, TryCast(current, JObject)?(child.Name))
+        Next
+        Return node
+    End Function
 
     ''' <summary>
     ''' Sets the node at keys(depth...) under parent, creating the nodes above it. A null value
