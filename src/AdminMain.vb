@@ -6,7 +6,7 @@ Imports iTextSharp.text
 Imports iTextSharp.text.pdf
 Imports Newtonsoft.Json
 Public Class AdminMain
-    Dim ifc As FirebaseConfig = New FirebaseConfig With {
+    Dim Config As FirebaseConfig = New FirebaseConfig With {
         .AuthSecret = "YOUR_FIREBASE_AUTH_SECRET",
         .BasePath = My.Settings.BasePath
     }
@@ -40,37 +40,35 @@ Public Class AdminMain
     Private Sub Guna2GradientButton1_Click(sender As Object, e As EventArgs) Handles Guna2GradientButton1.Click
         ' One PDF column per grid column. Cells are added header first, then row by row, so the
         ' table wraps every ColumnCount cells.
-        Dim pdft As PdfPTable = New PdfPTable(Guna2DataGridView1.ColumnCount)
-        pdft.DefaultCell.Padding = 6
-        pdft.WidthPercentage = 80
-        pdft.HorizontalAlignment = Element.ALIGN_LEFT
-        pdft.DefaultCell.BorderWidth = 2
+        Dim pdfTable As PdfPTable = New PdfPTable(Guna2DataGridView1.ColumnCount)
+        pdfTable.DefaultCell.Padding = 6
+        pdfTable.WidthPercentage = 80
+        pdfTable.HorizontalAlignment = Element.ALIGN_LEFT
+        pdfTable.DefaultCell.BorderWidth = 2
         For Each column As DataGridViewColumn In Guna2DataGridView1.Columns
             Dim cell As PdfPCell = New PdfPCell(New Phrase(column.HeaderText))
             cell.BackgroundColor = New BaseColor(100, 88, 255)
-            pdft.AddCell(cell)
+            pdfTable.AddCell(cell)
         Next
         Dim cValue As String = ""
-        Dim i As Integer = 0
         For Each row As DataGridViewRow In Guna2DataGridView1.Rows
             For Each cellc As DataGridViewCell In row.Cells
                 cValue = CStr(cellc.FormattedValue)
-                pdft.AddCell(Convert.ToString(cValue))
+                pdfTable.AddCell(cValue)
             Next
         Next
         Dim fdb As FolderBrowserDialog = New FolderBrowserDialog()
-        Dim result As DialogResult = fdb.ShowDialog()
+        fdb.ShowDialog()
         ' Cancelling the dialog leaves SelectedPath empty, so no file is written.
         If Not fdb.SelectedPath.Equals(String.Empty) Then
-            Dim datetm As String = Now.ToString()
             ' FileMode.Create overwrites any existing report of the same name in that folder.
-            Using steam As FileStream = New FileStream(fdb.SelectedPath + "\Daily Report.pdf", FileMode.Create)
+            Using stream As FileStream = New FileStream(fdb.SelectedPath + "\Daily Report.pdf", FileMode.Create)
                 Dim document As Document = New Document(PageSize.A1, 10, 10, 10, 0)
-                PdfWriter.GetInstance(document, steam)
+                PdfWriter.GetInstance(document, stream)
                 document.Open()
-                document.Add(pdft)
+                document.Add(pdfTable)
                 document.Close()
-                steam.Close()
+                stream.Close()
                 Main.Guna2MessageDialog1.Buttons = Guna.UI2.WinForms.MessageDialogButtons.OK
                 Main.Guna2MessageDialog1.Show("Daily Vehicle Records has been generated successfully")
             End Using
@@ -86,7 +84,7 @@ Public Class AdminMain
         Try
             ' The client is only created here, so delete works only after a fetch has run on this
             ' form.
-            client = New FireSharp.FirebaseClient(ifc)
+            client = New FireSharp.FirebaseClient(Config)
             Dim response As FirebaseResponse = client.Get("Transactionn")
             ' The response is deserialised into a dictionary keyed by node name. An empty node
             ' gives Nothing, and the loop in FetchDataInDataGrid then throws into its catch.
@@ -105,7 +103,7 @@ Public Class AdminMain
         Else
             Dim dialogResult As MsgBoxResult
             Main.Guna2MessageDialog1.Buttons = Guna.UI2.WinForms.MessageDialogButtons.YesNo
-            dialogResult = CType(Main.Guna2MessageDialog1.Show("Are you sure, you want to delete this record?", "Confirm"), MsgBoxResult)
+            dialogResult = Main.Guna2MessageDialog1.Show("Are you sure, you want to delete this record?", "Confirm")
             If dialogResult = MsgBoxResult.Yes Then
                 ' The delete path uses the Transaction_ID cell, so that column must stay at index
                 ' 10 in both the designer column order and the Rows.Add call.
