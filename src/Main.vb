@@ -11,7 +11,7 @@ Public Class Main
     ''' <summary>
     ''' Holds the transaction number of the current save; DoWork reloads it from "Inc" each time.
     ''' </summary>
-    Dim x As Integer = 0 'The number will be counting up
+    Dim Transaction_Number As Integer = 0 'The number will be counting up
     Dim Customer_Name As String
     Dim Customer_ID As String
     Dim Phone_No As String
@@ -73,8 +73,7 @@ Public Class Main
             'This will pick the second selectioninto the valu db and then extract the price and commission to calculate and the finance
             Dim Response As FirebaseResponse =
                 Client.Get("Vehicles/" & Guna2ComboBox1.Text & "/" & Guna2ComboBox2.Text)
-            Dim obj As New Category()
-            obj = Response.ResultAs(Of Category)
+            Dim obj As Category = Response.ResultAs(Of Category)
             Guna2TextBox4.Text = obj.Price
             Guna2TextBox8.Text = obj.Finance
             ' For example, if the factor were 0.05, a price of 20000 would show 1000.
@@ -149,7 +148,7 @@ Public Class Main
                             "Price >>  " & Payment_Method & ": " & Price & vbNewLine &
                             "Commission >>  " & Guna2TextBox6.Text & vbNewLine &
                             "Number Plate >> " & Guna2TextBox5.Text & vbNewLine &
-                            "Discord_ID >>  " & Login.did)
+                            "Discord_ID >>  " & Login.DiscordID)
                     End If
                 Else
                     Guna2MessageDialog1.Buttons = MessageDialogButtons.OK
@@ -177,7 +176,7 @@ Public Class Main
             ' becomes 42, and the record goes to Transactionn/42.
             Dim Response As FirebaseResponse = Client.Set("Inc", incrementer)
             incrementer = Response.ResultAs(Of Transaction)
-            x = CInt(incrementer.Transaction_ID)
+            Transaction_Number = CInt(incrementer.Transaction_ID)
             Dim data As New InsData With {
                 .Customer_Name = Customer_Name,
                 .Customer_ID = Customer_ID,
@@ -189,11 +188,11 @@ Public Class Main
                 .Payment_Method = Payment_Method,
                 .Sold_By = Sold_By,
                 .TimeStamp = Current_Time_UK.ToString(),
-                .TID = x.ToString()
+                .TID = Transaction_Number.ToString()
                         }
 
             ' The counter is written before the record it numbers.
-            Dim setdata = Client.Set("Transactionn/" & x.ToString(), data)
+            Client.Set("Transactionn/" & Transaction_Number.ToString(), data)
 
             Guna2MessageDialog1.Buttons = MessageDialogButtons.OK
             Invoke(Sub() Guna2MessageDialog1.Show("Success"))
@@ -224,9 +223,9 @@ Public Class Main
                 TimeZoneInfo.ConvertTimeFromUtc(result.NtpTime,
                                                 TimeZoneInfo.FindSystemTimeZoneById("GMT Standard Time"))
 
-            Dim Current_Time_UNC As String = "yyyy-MM-dd HH:mm:ss"
+            Dim Time_Format As String = "yyyy-MM-dd HH:mm:ss"
             ' The round trip through a string drops fractional seconds.
-            Current_Time_UK = CDate(Format(Current_Time_UK, Current_Time_UNC))
+            Current_Time_UK = CDate(Format(Current_Time_UK, Time_Format))
         Catch ex As Exception
             Guna2MessageDialog1.Buttons = MessageDialogButtons.OK
             Invoke(Sub() Guna2MessageDialog1.Show(ex.ToString()))
@@ -235,7 +234,7 @@ Public Class Main
 
     Private Sub Guna2GradientButton2_Click(sender As Object, e As EventArgs) Handles Guna2GradientButton2.Click
         'CLEAR BUTTON
-        x = 0
+        Transaction_Number = 0
         Guna2TextBox1.Text = ""
         Guna2TextBox2.Text = ""
         Guna2TextBox3.Text = ""
