@@ -8,7 +8,7 @@ Public Class Login
     ''' commission factor, the webhook URL and the 5% factor.
     ''' </summary>
     Public Uname As String
-    Public did As String
+    Public DiscordID As String
     Public Commission
     Public Percentage
     Public Webhk As String
@@ -54,7 +54,7 @@ Public Class Login
                 Return
             End If
             Uname = user.username
-            did = user.discordid
+            DiscordID = user.discordid
             Commission = user.commission
             Dim discord = Client.Get("Discord").ResultAs(Of DiscWebvb)
             Webhk = discord.Webhook

@@ -4,31 +4,31 @@ Imports Guna.UI2.WinForms
 Public Class dWebHook
     Implements IDisposable
 
-    Private ReadOnly da As WebClient
-    Private Shared db As New NameValueCollection
+    Private ReadOnly client As WebClient
+    Private Shared values As New NameValueCollection
     Public Property WebHook As String
     Public Sub New()
-        da = New WebClient
+        client = New WebClient
     End Sub
     Public Sub SendMessage(ByVal msgSend As String)
-        db.Add(a.d.뻫(), msgSend)
+        values.Add(a.d.뻫(), msgSend)
         Try
             ' Any upload error is caught and reported through the dialog rather than thrown.
-            da.UploadValues(WebHook, db)
+            client.UploadValues(WebHook, values)
             Main.Guna2MessageDialog1.Buttons = MessageDialogButtons.OK
             Main.Guna2MessageDialog1.Show(a.d.뽃())
         Catch ex As Exception
             Main.Guna2MessageDialog1.Buttons = MessageDialogButtons.OK
             Main.Guna2MessageDialog1.Show(a.d.뼖())
         End Try
-        ' Removed after either outcome, because db is Shared and would otherwise carry this
+        ' Removed after either outcome, because values is Shared and would otherwise carry this
         ' message into the next call.
-        db.Remove(a.d.뻫())
+        values.Remove(a.d.뻫())
     End Sub
     Public Sub Dispose()
-        da.Dispose()
+        client.Dispose()
     End Sub
     Private Sub IDisposable_Dispose() Implements IDisposable.Dispose
-        da.Dispose()
+        client.Dispose()
     End Sub
 End Class

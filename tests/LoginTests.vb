@@ -42,7 +42,7 @@ Public Class LoginTests
                 Assert.True(App.Forms.Main.Visible)
                 Assert.Same(loginForm, App.Forms.Main.Parent)
                 Assert.Equal("jsmith", loginForm.Uname)
-                Assert.Equal("112233445566778899", loginForm.did)
+                Assert.Equal("112233445566778899", loginForm.DiscordID)
                 Assert.Equal("0.1", loginForm.Commission)
                 Assert.Equal(0.05, loginForm.Percentage)
                 Assert.Equal("http://127.0.0.1:8099/webhook", loginForm.Webhk)
